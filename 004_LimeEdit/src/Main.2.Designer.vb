@@ -1,0 +1,51 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ColorDialog2 As System.Windows.Forms.ColorDialog
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitScreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VirticalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HorazontalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TagsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BodybodyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HeadheadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CentercenterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FontfontToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DivdivToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HeaderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents H1h1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents H2h2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents H3h3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewLineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LinkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox2 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents InsertLinkToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HidePreviewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UndoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SelectAllToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MakeHorizontalLineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FromFileWontShowOnWebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialog2 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents FromWebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GotoLineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,49 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenCSSEditorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InsertTableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GoToLimeEditFTPToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReportBugsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FormToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextboxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextfeildToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YoutubeVideoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TemplatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BookmarksToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NewWindowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewTableToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AddRowToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddColumnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AddBothToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EasyTagsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextFieldToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SameProcessToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DifferentProcessToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AudioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SystemInfoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ClickHereToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FaceBookLikeBoxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LikeBoxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CommentsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VideoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SubscribeButtonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LimeBrowserToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RedirectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ShowStartupScreenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
