@@ -1053,7 +1053,9 @@ Public Property TextEditor_CommentTextColor() As Color
         ' This replaces the caret's current line in the editor with the colored copy. The caret
         ' must therefore still be on the line whose text was passed in.
         RTF.Select(LineStartPosition, LineLength)
-        RTF.SelectedRtf = RTF_Temp.SelectedRtf
+        ' Mono's RichTextBox ends the copied RTF with a paragraph mark, which would add a line
+        ' break, and fails to insert an empty line; an empty line has nothing to colour.
+        If Text <> "" Then RTF.SelectedRtf = Replace(RTF_Temp.SelectedRtf, "\par" & vbLf & "}", "}")
 
         LockUpdate(False)
         ' Clearing the flag means the next KeyUp recolors only if a later key marks the text

@@ -60,7 +60,7 @@ Public Class LimeBrowser
     End Sub
 
     Private Sub SavePageAsHTMLToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SavePageAsHTMLToolStripMenuItem.Click
-        SaveFileDialog1.FileName = WebBrowser1.Document.Title
+        SaveFileDialog1.FileName = WebBrowser1.DocumentTitle
         If SaveFileDialog1.ShowDialog() <> DialogResult.OK OrElse SaveFileDialog1.FileName = "" Then
 
         Else

@@ -353,7 +353,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub SaveAsToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
-        SaveFileDialog1.FileName = WebBrowser1.Document.Title
+        SaveFileDialog1.FileName = WebBrowser1.DocumentTitle
 
         If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK AndAlso Not SaveFileDialog1.FileName = "" Then
 

@@ -318,7 +318,7 @@ Partial Public Class Main
             ElseIf MessageBox.Show("Do you want to save your changes?", "Save Changes", _
                 MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes _
             Then
-                SaveFileDialog1.FileName = WebBrowser1.Document.Title
+                SaveFileDialog1.FileName = WebBrowser1.DocumentTitle
 
                 SaveFileDialog1.ShowDialog()
                 If SaveFileDialog1.FileName <> "" Then

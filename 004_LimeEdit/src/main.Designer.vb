@@ -569,7 +569,7 @@ Partial Class Main
         'YoutubeVideoToolStripMenuItem
         '
         Me.YoutubeVideoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VideoToolStripMenuItem, Me.SubscribeButtonToolStripMenuItem})
-        Me.YoutubeVideoToolStripMenuItem.Image = My.Resources.Resources.youtubeicon
+        Me.YoutubeVideoToolStripMenuItem.Image = My.Resources.Resources.youtube_icon1
         Me.YoutubeVideoToolStripMenuItem.Name = "YoutubeVideoToolStripMenuItem"
         resources.ApplyResources(Me.YoutubeVideoToolStripMenuItem, "YoutubeVideoToolStripMenuItem")
         '

@@ -43,6 +43,162 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property Opened() As String
+            Get
+                Return CType(Me("Opened"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Opened") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("3.0")> _
+        Public Property Version() As String
+            Get
+                Return CType(Me("Version"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Version") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property FirstRun() As Boolean
+            Get
+                Return CType(Me("FirstRun"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("FirstRun") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property ColorRFS() As Boolean
+            Get
+                Return CType(Me("ColorRFS"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("ColorRFS") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property autoupdate() As Boolean
+            Get
+                Return CType(Me("autoupdate"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("autoupdate") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property linenum() As Boolean
+            Get
+                Return CType(Me("linenum"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("linenum") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property SyntaxHighlight() As Boolean
+            Get
+                Return CType(Me("SyntaxHighlight"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("SyntaxHighlight") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property startup() As Boolean
+            Get
+                Return CType(Me("startup"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("startup") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property systray() As Boolean
+            Get
+                Return CType(Me("systray"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("systray") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property EnterBR() As Boolean
+            Get
+                Return CType(Me("EnterBR"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("EnterBR") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property RightClickTag() As Boolean
+            Get
+                Return CType(Me("RightClickTag"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("RightClickTag") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Red")> _
+        Public Property HTMLColor() As Global.System.Drawing.Color
+            Get
+                Return CType(Me("HTMLColor"), Global.System.Drawing.Color)
+            End Get
+            Set(ByVal value As Global.System.Drawing.Color)
+                Me("HTMLColor") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("Blue")> _
+        Public Property NTC() As Global.System.Drawing.Color
+            Get
+                Return CType(Me("NTC"), Global.System.Drawing.Color)
+            End Get
+            Set(ByVal value As Global.System.Drawing.Color)
+                Me("NTC") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
