@@ -193,7 +193,6 @@ Partial Class Csseditor
         Me.TalroZa1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TalroZa1.Location = New System.Drawing.Point(0, 24)
         Me.TalroZa1.Name = "TalroZa1"
-        Me.TalroZa1.SelectedRTF = "{\rtf1\ansi\ansicpg1252\deff0\deflang1033\uc1 }" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         Me.TalroZa1.SelectedText = ""
         Me.TalroZa1.Sidebar_BackgroundColor = System.Drawing.Color.WhiteSmoke
         Me.TalroZa1.Sidebar_Font = New System.Drawing.Font("Verdana", 7.0!)

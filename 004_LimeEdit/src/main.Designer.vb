@@ -194,7 +194,6 @@ Partial Class Main
         '
         resources.ApplyResources(Me.TalroZa1, "TalroZa1")
         Me.TalroZa1.Name = "TalroZa1"
-        Me.TalroZa1.SelectedRTF = "{\rtf1\ansi\ansicpg1252\deff0\deflang1033\uc1 }" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         Me.TalroZa1.SelectedText = ""
         Me.TalroZa1.Sidebar_BackgroundColor = System.Drawing.Color.WhiteSmoke
         Me.TalroZa1.Sidebar_Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -28,7 +28,7 @@ int SendMessageA(int hwnd, int wMsg, int wParam, int lParam)
     if (!send) {
         Dl_info info;
         char here[4096], path[4200];
-        dladdr((void *)SendMessageA, &info);
+        dladdr(&send, &info);
         strncpy(here, info.dli_fname, sizeof here - 1);
         here[sizeof here - 1] = 0;
         snprintf(path, sizeof path, "%s/User32Stub.dll", dirname(here));
