@@ -10,4 +10,6 @@ sleep 1
 runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
 cd bin/tests
 export DISPLAY=:77 MONO_IOMAP=all
-mono "$runner" InkEdit.Tests.dll LimeEdit.Tests.dll -noshadow
+for tests in InkEdit.Tests.dll LimeEdit.Tests.dll; do
+    mono "$runner" "$tests" -noshadow
+done

@@ -1,0 +1,136 @@
+Imports System.IO
+Imports System.Reflection
+Imports LimeEdit.My
+
+' The main window's own jobs, through its menu items and handlers as the program wires them.
+Public Class MainTests
+    Implements IDisposable
+
+    Private ReadOnly Editor As talroZa.talroZa
+
+    Public Sub New()
+        MySettings.Default.FirstRun = False
+        MySettings.Default.startup = False
+        MySettings.Default.autoupdate = False
+        MySettings.Default.linenum = True
+        MySettings.Default.SyntaxHighlight = True
+        MySettings.Default.EnterBR = False
+        MySettings.Default.RightClickTag = True
+        MyProject.Forms.Main.Show()
+        Editor = MyProject.Forms.Main.TalroZa1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MyProject.Forms.Main = Nothing
+    End Sub
+
+    Private Shared Sub Raise(ByVal Target As Control, ByVal EventName As String, ByVal Args As EventArgs)
+        GetType(Control).GetMethod(EventName, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Target, {Args})
+    End Sub
+
+    <Fact>
+    Public Sub MainLoadAppliesTheSettings()
+        MyProject.Forms.Main = Nothing
+        MySettings.Default.linenum = False
+        MySettings.Default.SyntaxHighlight = False
+        MySettings.Default.HTMLColor = Color.Green
+        MySettings.Default.NTC = Color.Purple
+        MySettings.Default.Opened = "old.html"
+        MyProject.Forms.Main.Show()
+
+        With MyProject.Forms.Main.TalroZa1
+            Assert.False(.Sidebar_ShowLineNumbers)
+            Assert.False(.TextEditor_ColorCode)
+            Assert.Equal(Color.Green, .TextEditor_KeywordTextColor)
+            Assert.Equal(Color.Purple, .TextEditor_NormalTextColor)
+        End With
+        Assert.Equal("", MySettings.Default.Opened)
+        MySettings.Default.HTMLColor = Color.Red
+        MySettings.Default.NTC = Color.Blue
+    End Sub
+
+    <Fact>
+    Public Sub TagsWrapTheSelectionOrOpenAnEmptyPair()
+        Editor.Text = "hello"
+        Editor.SelectAll()
+        MyProject.Forms.Main.BoldToolStripMenuItem.PerformClick()
+        Assert.Equal("<B>hello</B>", Editor.Text)
+
+        Editor.SelectText(0, 0)
+        MyProject.Forms.Main.DivdivToolStripMenuItem.PerformClick()
+        Assert.Equal("<div>" & vbLf & vbLf & "</div><B>hello</B>", Editor.Text.Replace(vbCr, ""))
+    End Sub
+
+    <Fact>
+    Public Sub InsertNewTableAddsATableAtTheCaret()
+        Editor.Text = "<body></body>"
+        Editor.SelectText(6, 0)
+        MyProject.Forms.Main.NewTableToolStripMenuItem.PerformClick()
+        Assert.Equal("<body><table border='1'>" & vbLf & vbLf & "</table></body>", Editor.Text.Replace(vbCr, ""))
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheEditorToTheOpenedFile()
+        Dim Path As String = IO.Path.GetTempFileName()
+        MySettings.Default.Opened = Path
+        Editor.Text = "<p>saved</p>"
+        MyProject.Forms.Main.SaveToolStripMenuItem.PerformClick()
+
+        Assert.Equal("<p>saved</p>", File.ReadAllText(Path).TrimEnd())
+        File.Delete(Path)
+    End Sub
+
+    <Fact>
+    Public Sub FileInfoShowsTheCaretLine()
+        Editor.Text = "<p>" & vbLf & "second"
+        Editor.SelectText(6, 0)
+        MyProject.Forms.FileInfo.Show()
+        Dim Until As Date = Now.AddSeconds(5)
+        While MyProject.Forms.FileInfo.Label4.Text <> "second" And Now < Until
+            Application.DoEvents()
+        End While
+
+        With MyProject.Forms.FileInfo
+            Assert.Equal("2", .Label2.Text)
+            Assert.Equal("second", .Label4.Text)
+            Assert.Equal("6", .Label6.Text)
+            Assert.Equal("2", .Label8.Text)
+        End With
+        MyProject.Forms.FileInfo.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EnterAddsABreakTagOnlyWhenChosen()
+        Editor.Text = "a"
+        Editor.SelectText(1, 0)
+        Raise(Editor.RTF, "OnKeyPress", New KeyPressEventArgs(vbCr))
+        Assert.Equal("a", Editor.Text)
+
+        MySettings.Default.EnterBR = True
+        Raise(Editor.RTF, "OnKeyPress", New KeyPressEventArgs(vbCr))
+        Assert.Equal("a<br>", Editor.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RightClickListInsertsTheChosenTag()
+        Dim List As ListBox = MyProject.Forms.Main.ListBox1
+        Editor.Text = "text"
+        Editor.SelectText(0, 0)
+        Raise(Editor.RTF, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Assert.False(List.Visible)
+
+        Raise(Editor.RTF, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+        Assert.True(List.Visible)
+        List.SelectedIndex = 0
+        Raise(List, "OnDoubleClick", EventArgs.Empty)
+        Assert.Equal(List.Items(0) & "text", Editor.Text)
+        Assert.False(List.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub RightClickShowsNoListWhenTurnedOff()
+        MySettings.Default.RightClickTag = False
+        Raise(Editor.RTF, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
+        Assert.False(MyProject.Forms.Main.ListBox1.Visible)
+    End Sub
+End Class
