@@ -50,6 +50,14 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub SavedSettingsReadBackTheirValues()
+        MySettings.Default.Save()
+        MySettings.Default.Reload()
+        Assert.Equal("3.0", MySettings.Default.Version)
+        Assert.True(MySettings.Default.ColorRFS)
+    End Sub
+
+    <Fact>
     Public Sub TagsWrapTheSelectionOrOpenAnEmptyPair()
         Editor.Text = "hello"
         Editor.SelectAll()
