@@ -1054,8 +1054,10 @@ Public Property TextEditor_CommentTextColor() As Color
         ' must therefore still be on the line whose text was passed in.
         RTF.Select(LineStartPosition, LineLength)
         ' Mono's RichTextBox ends the copied RTF with a paragraph mark, which would add a line
-        ' break, and fails to insert an empty line; an empty line has nothing to colour.
+        ' break, fails to insert an empty line (which has nothing to colour) and leaves the text
+        ' after the insertion selected.
         If Text <> "" Then RTF.SelectedRtf = Replace(RTF_Temp.SelectedRtf, "\par" & vbLf & "}", "}")
+        RTF.SelectionLength = 0
 
         LockUpdate(False)
         ' Clearing the flag means the next KeyUp recolors only if a later key marks the text

@@ -35,14 +35,14 @@ Partial Class ClipboardInfo
         Me.TextBox1.Location = New System.Drawing.Point(12, 12)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(360, 180)
-        Me.TextBox1.TabIndex = 0
+        Me.TextBox1.TabIndex = 2
         '
         'Button1
         '
         Me.Button1.Location = New System.Drawing.Point(216, 198)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
+        Me.Button1.TabIndex = 0
         Me.Button1.Text = "Clear"
         Me.Button1.UseVisualStyleBackColor = True
         '
@@ -51,7 +51,7 @@ Partial Class ClipboardInfo
         Me.Button2.Location = New System.Drawing.Point(297, 198)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 2
+        Me.Button2.TabIndex = 1
         Me.Button2.Text = "Close"
         Me.Button2.UseVisualStyleBackColor = True
         '

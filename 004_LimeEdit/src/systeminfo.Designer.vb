@@ -33,14 +33,14 @@ Partial Class systeminfo
         Me.TextBox1.Location = New System.Drawing.Point(12, 12)
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(360, 120)
-        Me.TextBox1.TabIndex = 0
+        Me.TextBox1.TabIndex = 1
         '
         'Button1
         '
         Me.Button1.Location = New System.Drawing.Point(297, 138)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
-        Me.Button1.TabIndex = 1
+        Me.Button1.TabIndex = 0
         Me.Button1.Text = "Close"
         Me.Button1.UseVisualStyleBackColor = True
         '

@@ -56,15 +56,16 @@ Public Class TalroZaTests
 
     <Fact>
     Public Sub AnEditedLineIsColouredAsItIsTyped()
-        Editor.Text = "x" & vbLf & "<html> y <!-- note"
+        Editor.Text = "x" & vbLf & "<html> y <!-- note" & vbLf & "end"
         Editor.SelectText(20, 0)
         Editor.RTF.Modified = True
         Press(Keys.A, "OnKeyUp")
 
+        Assert.Equal("x" & vbLf & "<html> y <!-- note" & vbLf & "end", Editor.Text)
+        Assert.Equal(0, Editor.RTF.SelectionLength)
         Assert.Equal(Color.Red.ToArgb(), ColorAt(3).ToArgb())
         Assert.Equal(Color.Blue.ToArgb(), ColorAt(9).ToArgb())
         Assert.Equal(Color.Green.ToArgb(), ColorAt(13).ToArgb())
-        Assert.Equal("x" & vbLf & "<html> y <!-- note", Editor.Text)
     End Sub
 
     <Fact>
