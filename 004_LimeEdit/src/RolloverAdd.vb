@@ -18,9 +18,7 @@ Public Class RolloverAdd
         ElseIf TextBox2.Text = "" Then
             MsgBox("Please specify the mouse over image")
         Else
-            Dim normal As String = TextBox1.Text.Replace("\", "/")
-            Dim over As String = TextBox2.Text.Replace("\", "/")
-            Main.TalroZa1.SelectedText = "<img src='" & normal & "' onmouseover=""this.src='" & over & "'"" onmouseout=""this.src='" & normal & "'"">"
+            Main.TalroZa1.SelectedText = "<img src='" & TextBox1.Text & "' onmouseover=""this.src='" & TextBox2.Text & "'"" onmouseout=""this.src='" & TextBox1.Text & "'"">"
             Me.Close()
         End If
     End Sub

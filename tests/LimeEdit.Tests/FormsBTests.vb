@@ -35,8 +35,8 @@ Public Class FormsBTests
     Public Sub RolloverAddInsertsSwappingImage()
         Dim form = MyProject.Forms.RolloverAdd
         form.Show()
-        form.TextBox1.Text = "images\off.png"
-        form.TextBox2.Text = "images\on.png"
+        form.TextBox1.Text = "images/off.png"
+        form.TextBox2.Text = "images/on.png"
         form.Button3.PerformClick()
         Assert.Equal("<head><img src='images/off.png' onmouseover=""this.src='images/on.png'"" onmouseout=""this.src='images/off.png'""></head>", Editor.Text)
     End Sub

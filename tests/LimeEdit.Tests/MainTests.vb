@@ -136,6 +136,20 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub TheWysiwygEditorFormatsTheSelectionAndGoesBackToTheSource()
+        Dim Wysiwyg As LimeEdit.format = MyProject.Forms.format
+        Wysiwyg.Show()
+        Wysiwyg.Editor.DocumentHTML = "word"
+        Wysiwyg.SelectAllToolStripMenuItem1.PerformClick()
+        Wysiwyg.BoldToolStripMenuItem.PerformClick()
+        Wysiwyg.ImageToolStripMenuItem.PerformClick()
+        Wysiwyg.BackToLimeEditToolStripMenuItem.PerformClick()
+
+        Assert.Equal("<B>word</B><IMG src=''>", Editor.Text)
+        Assert.True(MyProject.Forms.Main.Visible)
+    End Sub
+
+    <Fact>
     Public Sub RightClickShowsNoListWhenTurnedOff()
         MySettings.Default.RightClickTag = False
         Raise(Editor.RTF, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0))
