@@ -178,11 +178,10 @@ Private Sub RTF_KeyPress(ByVal sender As System.Object, ByVal e As System.Window
 
                         ParseText(TextToColor)
 
-                        ' ParseText moved the selection, so the caret goes back. Setting the color
-                        ' with no selection makes the next typed characters normal text instead of
-                        ' inheriting a keyword or comment color.
+                        ' ParseText moved the selection, so the caret goes back. No colour is set
+                        ' with no selection: Mono's RichTextBox then fails to draw the line, and the
+                        ' next KeyUp recolours the line anyway.
                         RTF.SelectionStart = CurrentPosition
-                        RTF.SelectionColor = m_TextEditor_NormalTextColor
 
                     Else
 
@@ -1105,16 +1104,12 @@ Public Property TextEditor_CommentTextColor() As Color
                 StartPosition = RTF.SelectionStart
                 ParseText(LineText)
                 RTF.SelectionStart = StartPosition
-                ' This resets the typing color at the end of each line, for the same reason as in
-                ' KeyUp.
-                RTF.SelectionColor = m_TextEditor_NormalTextColor
             Next
 
             RTF.SelectionStart = CurrentPosition
         Else
             ParseText(LineText)
             RTF.SelectionStart = CurrentPosition
-            RTF.SelectionColor = m_TextEditor_NormalTextColor
         End If
 
         LockUpdate(False)

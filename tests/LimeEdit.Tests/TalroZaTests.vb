@@ -69,6 +69,19 @@ Public Class TalroZaTests
     End Sub
 
     <Fact>
+    Public Sub ALineTypedAtTheEndOfTheTextIsStillDrawn()
+        Editor.TextEditor_NormalTextColor = Color.Black
+        For Each Typed As Char In "x html:"
+            Press(Keys.A, "OnKeyDown")
+            Editor.SelectedText = Typed
+            Press(Keys.A, "OnKeyUp")
+        Next
+
+        Assert.Equal("x html:", Editor.Text)
+        Editor.RTF.DrawToBitmap(New Bitmap(200, 50), New Rectangle(0, 0, 200, 50))
+    End Sub
+
+    <Fact>
     Public Sub ACommentMarkerInsideQuotesIsNotAComment()
         Editor.Text = "a = ""<!-- b"" <!-- c"
         Editor.RecolorCode()
