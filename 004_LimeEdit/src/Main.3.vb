@@ -307,7 +307,8 @@ Partial Public Class Main
 
             ElseIf True Then
                 e.Cancel = False
-
+                ' Mono's Application.Exit raises Closing again on this form: it must not ask again.
+                RemoveHandler Me.Closing, AddressOf Form1_Closing
                 Application.Exit()
             End If
         Else
@@ -332,6 +333,7 @@ Partial Public Class Main
 
                 End If
             ElseIf True Then
+                RemoveHandler Me.Closing, AddressOf Form1_Closing
                 Application.Exit()
 
             End If
