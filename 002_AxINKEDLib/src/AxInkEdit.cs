@@ -1,4 +1,4 @@
-// Stands in for the AxHost wrapper of the InkEdit control. Under Mono an AxHost cannot be shown and
+// The WinForms wrapper of the InkEdit control. Under Mono an AxHost cannot be shown and
 // AxHost.ConnectionPointCookie is not implemented, so this is a plain Control that creates the
 // control by its class at run time, shows it filling itself and advises its own event sink on it.
 namespace AxINKEDLib
