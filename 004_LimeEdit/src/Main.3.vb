@@ -309,6 +309,8 @@ Partial Public Class Main
                 e.Cancel = False
                 ' Mono's Application.Exit raises Closing again on this form: it must not ask again.
                 RemoveHandler Me.Closing, AddressOf Form1_Closing
+                ' A tray icon left visible holds or breaks Mono's exit, as the tray's own Exit knows.
+                NotifyIcon1.Visible = False
                 Application.Exit()
             End If
         Else
@@ -379,6 +381,8 @@ Partial Public Class Main
     End Sub
 
     Private Sub HideCodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HideCodeToolStripMenuItem.Click
+        ' .NET shows the preview when both panels would be collapsed; Mono collapses both.
+        SplitContainer1.Panel2Collapsed = False
         SplitContainer1.Panel1Collapsed = True
         MenuStrip2.Visible = True
 
@@ -583,7 +587,8 @@ Partial Public Class Main
     Private Sub DifferentProcessToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DifferentProcessToolStripMenuItem.Click
         If IO.File.Exists(Application.StartupPath & "\LimeEdit.exe") Then
 
-            System.Diagnostics.Process.Start(Application.StartupPath & "\LimeEdit.exe")
+            ' Mono takes the new process's folder from the last "/" of this path, so it needs no "\".
+            System.Diagnostics.Process.Start(IO.Path.Combine(Application.StartupPath, "LimeEdit.exe"))
         Else
             MsgBox("LimeEdit.exe has been renamed, therefore we could not open a new window." & vbNewLine & "The open in same process tool will work either way.")
         End If
