@@ -146,7 +146,7 @@ Module modExportToHtml
                         'Quote Idenifier
                         If TmpChar = """" Then InQuote = Not InQuote
                         'Comment Idenifier
-                        If TmpChar & Mid(TmpString, X, Len(CommentCharacter) - 1) = CommentCharacter Then
+                        If TmpChar & Mid(TmpString, X + 1, Len(CommentCharacter) - 1) = CommentCharacter Then
                             ' Outside a quote, the rest of the line from here is wrapped in the
                             ' comment tag. The loop then stops, so no keyword colouring happens
                             ' after it.

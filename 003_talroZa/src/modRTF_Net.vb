@@ -79,6 +79,7 @@ Module modRTF_Net
 
             ' Converts to the zero-based index that EM_LINEINDEX expects.
             rtf.SelectionStart = SendMessage(rtf.Handle.ToInt32, EM_LINEINDEX, LineNumber - 1, 0)
+            rtf.SelectionLength = 0
             If LinePosition = LinePosition.LinePosition_End Then
                 ' SelectionStart is now at the line start, so LineLength measures this line. For
                 ' example, a start of 20 and a length of 7 puts the caret at 27.

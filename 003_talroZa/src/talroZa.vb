@@ -20,7 +20,7 @@ Public Class talroZa
     Dim UndoFlag As Boolean
 
     Dim UndoHistory As String
-    Dim UndoHistoryPosition As Integer
+    Dim UndoHistoryPosition As Integer = -1
 
     '~~~~~~~~~~~~~~~~~~~~~~~~~~~
     'Line Numbering Sidebar Stuff

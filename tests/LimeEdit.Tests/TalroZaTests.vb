@@ -55,6 +55,16 @@ Public Class TalroZaTests
     End Sub
 
     <Fact>
+    Public Sub GoToLineLeavesNothingSelected()
+        Editor.Text = "alpha" & vbLf & "beta" & vbLf & "gamma" & vbLf & "delta" & vbLf & "end"
+        Editor.SelectText(0, 5)
+
+        Editor.GoToLine(4)
+        Assert.Equal(22, Editor.RTF.SelectionStart)
+        Assert.Equal(0, Editor.RTF.SelectionLength)
+    End Sub
+
+    <Fact>
     Public Sub AnEditedLineIsColouredAsItIsTyped()
         Editor.Text = "x" & vbLf & "<html> y <!-- note" & vbLf & "end"
         Editor.SelectText(20, 0)
@@ -104,6 +114,14 @@ Public Class TalroZaTests
         Editor.SelectedText = "e"
         Editor.Undo()
         Assert.Equal("abce", Editor.Text.TrimEnd(vbLf))
+    End Sub
+
+    <Fact>
+    Public Sub UndoBeforeAnyEditLeavesTheText()
+        Editor.Text = "line one" & vbLf & "line two"
+
+        Editor.Undo()
+        Assert.Equal("line one" & vbLf & "line two", Editor.Text)
     End Sub
 
     Private Function Dialog() As Form
@@ -166,6 +184,14 @@ Public Class TalroZaTests
         Editor.ExportToHtml(Path, False)
         Assert.EndsWith(">a<b<br>c</body></html>", File.ReadAllText(Path))
         File.Delete(Path)
+    End Sub
+
+    <Fact>
+    Public Sub HtmlExportStartsACommentOnlyAtTheWholeMarker()
+        Editor.TextEditor_CommentCharacter = "//"
+        Editor.Text = "<p> Hi & bye </p> // c"
+
+        Assert.Equal("&lt;p&gt; Hi &amp; bye &lt;/p&gt; <font color=""Green"">// c </font> <br>", Editor.ConvertToHTML(False, False, True))
     End Sub
 
     <Fact>
