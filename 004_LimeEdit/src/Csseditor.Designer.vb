@@ -175,7 +175,6 @@ Partial Class Csseditor
         '
         'OpenFileDialog1
         '
-        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
         Me.OpenFileDialog1.Filter = "CSS Stylesheet |*.css|All Files|*.*"
         '
         'WebBrowser1

@@ -78,4 +78,8 @@ Public Class LimeBrowser
         Main.NewToolStripMenuItem.PerformClick()
         Main.TalroZa1.Text = WebBrowser1.DocumentText
     End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
 End Class

@@ -89,9 +89,9 @@ Public Class publish
 
         'Show Open dialog. 
         myOpenDialog.FileName = TextBox1.Text
-        myOpenDialog.ShowDialog()   ' Show the dialog.
-        ' FileName replaces the folder in TextBox2, which the save step uses as its base path.
-        TextBox2.Text = myOpenDialog.FileName
+        If myOpenDialog.ShowDialog() <> DialogResult.OK Then Exit Sub   ' Show the dialog.
+        ' The chosen file's folder replaces the one in TextBox2, which the save step uses as its base path.
+        TextBox2.Text = Path.GetDirectoryName(myOpenDialog.FileName)
 
     End Sub
 End Class

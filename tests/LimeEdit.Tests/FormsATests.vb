@@ -33,6 +33,14 @@ Public Class FormsATests
     End Sub
 
     <Fact>
+    Public Sub LimeBrowserExitClosesIt()
+        Dim form = MyProject.Forms.LimeBrowser
+        form.Show()
+        form.ExitToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub ClipboardInfoClearEmptiesClipboard()
         Clipboard.SetText("copied")
         Dim form = MyProject.Forms.ClipboardInfo

@@ -32,6 +32,15 @@ Public Class FormsBTests
     End Sub
 
     <Fact>
+    Public Sub CsseditorImportLinksTheSavedStyleSheet()
+        Dim form = MyProject.Forms.Csseditor
+        form.Show()
+        form.SaveFileDialog1.FileName = "C:\site\style.css"
+        form.ImportToHTMLToolStripMenuItem.PerformClick()
+        Assert.Equal("<head><link rel='stylesheet' type='text/css' href='C:\site\style.css'></head>", Editor.Text)
+    End Sub
+
+    <Fact>
     Public Sub RolloverAddInsertsSwappingImage()
         Dim form = MyProject.Forms.RolloverAdd
         form.Show()
