@@ -324,7 +324,6 @@ Partial Public Class Main
         If SaveFirst = vbYes Then
             SaveToolStripMenuItem.PerformClick()
         Else
-            TalroZa1.Clear()
         End If
 
 

@@ -50,6 +50,48 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub TheSplashEndsQuietlyWhenMainClosesItselfInItsLoad()
+        MyProject.Forms.Main = Nothing
+        MySettings.Default.systray = False
+        ' As Main's update check does when an update is accepted.
+        AddHandler MyProject.Forms.Main.Load, Sub() MyProject.Forms.Main.Close()
+        Dim Splash As LimeEdit.SplashScreen1 = MyProject.Forms.SplashScreen1
+        Splash.Show()
+        GetType(LimeEdit.SplashScreen1).GetMethod("Timer1_Tick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Splash, {Splash.Timer1, EventArgs.Empty})
+
+        Assert.True(Splash.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub StartHandsTheGivenFileToLimeEdit()
+        ' Stand-ins for mono and python3 on the PATH record the script's call instead of starting a window.
+        Dim Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(Folder)
+        File.WriteAllText(Path.Combine(Folder, "mono"), "#!/bin/sh" & vbLf & "echo ""$@"" > """ & Folder & "/started""" & vbLf)
+        File.WriteAllText(Path.Combine(Folder, "python3"), "#!/bin/sh" & vbLf)
+        Process.Start(New ProcessStartInfo("chmod", "+x mono python3") With {.UseShellExecute = False, .WorkingDirectory = Folder}).WaitForExit()
+        Dim Start As New ProcessStartInfo("bash", Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../start.sh")) & " LimeEdit page.html") With {.UseShellExecute = False, .WorkingDirectory = Folder}
+        Start.EnvironmentVariables("PATH") = Folder & ":" & Environment.GetEnvironmentVariable("PATH")
+        Process.Start(Start).WaitForExit()
+
+        Assert.Equal("LimeEdit.exe " & Folder & "/page.html", File.ReadAllText(Path.Combine(Folder, "started")).Trim())
+        Directory.Delete(Folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub HideCodeWithThePreviewHiddenShowsThePreview()
+        With MyProject.Forms.Main
+            .HidePreviewToolStripMenuItem.PerformClick()
+            .HideCodeToolStripMenuItem.PerformClick()
+            Assert.False(.SplitContainer1.Panel2Collapsed)
+            Assert.True(.MenuStrip2.Visible)
+
+            .ShowCodeToolStripMenuItem.PerformClick()
+            Assert.False(.SplitContainer1.Panel1Collapsed)
+        End With
+    End Sub
+
+    <Fact>
     Public Sub SavedSettingsReadBackTheirValues()
         MySettings.Default.Save()
         MySettings.Default.Reload()
@@ -147,6 +189,26 @@ Public Class MainTests
 
         Assert.Equal("<B>word</B><IMG src=''>", Editor.Text)
         Assert.True(MyProject.Forms.Main.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub TheWysiwygEditorUndoesAndRedoesItsChanges()
+        Dim Wysiwyg As LimeEdit.format = MyProject.Forms.format
+        Wysiwyg.Show()
+        Wysiwyg.Editor.DocumentHTML = "hello world"
+        Wysiwyg.Editor.Select(6, 5)
+        Wysiwyg.BoldToolStripMenuItem.PerformClick()
+        Wysiwyg.Editor.SelectAll()
+        Wysiwyg.ItalicToolStripMenuItem.PerformClick()
+
+        Wysiwyg.UndoToolStripMenuItem.PerformClick()
+        Assert.Equal("hello <B>world</B>", Wysiwyg.Editor.DocumentHTML)
+        Wysiwyg.UndoToolStripMenuItem.PerformClick()
+        Wysiwyg.UndoToolStripMenuItem.PerformClick()
+        Assert.Equal("hello world", Wysiwyg.Editor.DocumentHTML)
+        Wysiwyg.RedoToolStripMenuItem.PerformClick()
+        Assert.Equal("hello <B>world</B>", Wysiwyg.Editor.DocumentHTML)
+        Wysiwyg.Close()
     End Sub
 
     <Fact>
