@@ -166,6 +166,8 @@ Partial Public Class Main
         End If
         Dim template As String = "<!DOCTYPE HTML PUBLIC '-//W3C//DTD HTML 4.0 Transitional//EN'>" & vbNewLine & "<HTML>" & vbNewLine & "<HEAD>" & vbNewLine & "<TITLE>Untitled HTML Document</TITLE>" & vbNewLine & "<META content='text/html; charset=utf-8' http-equiv=Content-Type>" & vbNewLine & "<META name=GENERATOR content='MSHTML 8.00.7600.16535'>" & vbNewLine & "</HEAD>" & vbNewLine & "<BODY>" & vbNewLine & vbNewLine & "</BODY>" & vbNewLine & "</HTML>"
         CheckForUpdate()
+        ' An accepted update closes Main: Mono disposes it at once, where .NET waits until Load ends.
+        If IsDisposed Then Exit Sub
         My.Settings.Opened = ""
         If My.Settings.linenum = True Then
             TalroZa1.Sidebar_ShowLineNumbers = True
