@@ -510,18 +510,21 @@ Public Property TextEditor_CommentTextColor() As Color
         RTF.LoadFile(Path)
         ' The snapshot belongs to the previous document, so it is dropped.
         UndoHistory = Nothing
+        UndoHistoryPosition = -1
 
     End Sub
     Public Sub LoadFile(ByVal Path As String, ByVal FileType As System.Windows.Forms.RichTextBoxStreamType)
 
         RTF.LoadFile(Path, FileType)
         UndoHistory = Nothing
+        UndoHistoryPosition = -1
 
     End Sub
     Public Sub LoadFile(ByVal Data As IO.Stream, ByVal FileType As System.Windows.Forms.RichTextBoxStreamType)
 
         RTF.LoadFile(Data, FileType)
         UndoHistory = Nothing
+        UndoHistoryPosition = -1
 
     End Sub
     Public Sub SaveFile(ByVal Path As String)

@@ -205,4 +205,19 @@ Public Class TalroZaTests
         Assert.Equal("<html>" & vbLf & "</html>", Editor.Text.TrimEnd(vbLf))
         File.Delete(Path)
     End Sub
+
+    <Fact>
+    Public Sub UndoAfterLoadFileLeavesTheLoadedText()
+        Dim Path As String = IO.Path.GetTempFileName()
+        Editor.Text = "first doc"
+        Editor.SelectText(0, 5)
+        Editor.Cut()
+        Editor.SaveFile(Path)
+        Editor.Text = "second"
+
+        Editor.LoadFile(Path)
+        Editor.Undo()
+        Assert.Equal(" doc", Editor.Text.TrimEnd(vbLf))
+        File.Delete(Path)
+    End Sub
 End Class
