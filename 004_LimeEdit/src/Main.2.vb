@@ -323,7 +323,6 @@ Partial Public Class Main
 
         If SaveFirst = vbYes Then
             SaveToolStripMenuItem.PerformClick()
-        Else
         End If
 
 
