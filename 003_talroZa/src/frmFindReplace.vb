@@ -58,11 +58,12 @@ Public Class frmFindReplace
 
     Private Sub FindTextDownward()
 
-        ' SelectionStart is 0-based and InStr is 1-based, so adding 2 starts one character past
-        ' the start of the selection and the current match is not found again. Example: a match
-        ' selected at index 4 resumes the search at position 6, which is index 5.
-        Me.FindStartPosition = (Me.m_CodeBox.RTF.SelectionStart + 2)
-        If Me.FindStartPosition >= Me.m_CodeBox.RTF.Text.Length Then
+        ' SelectionStart is 0-based and InStr is 1-based, so adding the selection's length and 1
+        ' starts right after the selection and the current match is not found again; with no
+        ' selection the search starts at the caret. Example: a match selected at index 4 with
+        ' length 2 resumes the search at position 7, which is index 6.
+        Me.FindStartPosition = (Me.m_CodeBox.RTF.SelectionStart + Me.m_CodeBox.RTF.SelectionLength + 1)
+        If Me.FindStartPosition > Me.m_CodeBox.RTF.Text.Length Then
 
             MessageBox.Show("No occurances of """ & Me.SearchText & """ were found", "Finished Find", MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
         Else
@@ -86,9 +87,9 @@ Public Class frmFindReplace
 
     Private Sub FindTextUpward()
 
-        ' InStrRev only looks at text ending before this 1-based position, so the current
-        ' selection is not found again.
-        Me.FindStartPosition = (Me.m_CodeBox.RTF.SelectionStart - 1)
+        ' InStrRev only looks at text ending at or before this 1-based position, which is the last
+        ' character before the selection, so the current selection is not found again.
+        Me.FindStartPosition = Me.m_CodeBox.RTF.SelectionStart
 
         ' InStrRev rejects a start of 0, and nothing lies above the first character anyway.
         If Me.FindStartPosition <= 0 Then
@@ -168,9 +169,8 @@ Public Class frmFindReplace
         ' Set the position to replace text
         Dim LastPos As Integer = Me.m_CodeBox.RTF.SelectionStart
 
-        ' Binary comparison makes Replace All case-sensitive whatever Match case shows. A count of
-        ' -1 replaces every occurrence.
-        Me.m_CodeBox.RTF.Text = Replace(Me.m_CodeBox.RTF.Text, Me.txtFindWhat.Text, Me.txtReplace.Text, 1, -1, CompareMethod.Binary)
+        ' Match case picks a binary or a text comparison. A count of -1 replaces every occurrence.
+        Me.m_CodeBox.RTF.Text = Replace(Me.m_CodeBox.RTF.Text, Me.txtFindWhat.Text, Me.txtReplace.Text, 1, -1, If(Me.chkReplaceMatchCase.Checked, CompareMethod.Binary, CompareMethod.Text))
 
         ' Recolor the code
         Me.m_CodeBox.RecolorCode()

@@ -36,9 +36,8 @@ Module modExportToHtml
         Else
             With HTMLCode
                 If IncludeHeader = True Then .Append(HTMLCode_Header)
-                ' Only LF becomes <br> here, and each tab becomes five &nbsp;. Characters such as
-                ' < and & pass through unescaped in this branch.
-                .Append(Replace(Replace(RTF.Text, vbLf, "<br>"), vbTab, "&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;"))
+                ' &, < and > are escaped, then LF becomes <br> and each tab becomes five &nbsp;.
+                .Append(Replace(Replace(Replace(Replace(Replace(RTF.Text, "&", "&amp;"), "<", "&lt;"), ">", "&gt;"), vbLf, "<br>"), vbTab, "&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;"))
                 If IncludeFooter = True Then .Append(HTMLCode_Footer)
             End With
         End If
@@ -79,7 +78,7 @@ Module modExportToHtml
         Else
             With HTMLCode
                 .Append(HTMLCode_Header)
-                .Append(Replace(Replace(RTF.Text, vbLf, "<br>"), vbTab, "&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;"))
+                .Append(Replace(Replace(Replace(Replace(Replace(RTF.Text, "&", "&amp;"), "<", "&lt;"), ">", "&gt;"), vbLf, "<br>"), vbTab, "&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;"))
                 .Append(HTMLCode_Footer)
             End With
         End If
@@ -146,12 +145,12 @@ Module modExportToHtml
                         'Quote Idenifier
                         If TmpChar = """" Then InQuote = Not InQuote
                         'Comment Idenifier
-                        If TmpChar & Mid(TmpString, X + 1, Len(CommentCharacter) - 1) = CommentCharacter Then
+                        If CommentCharacter <> "" AndAlso TmpChar & Mid(TmpString, X + 1, Len(CommentCharacter) - 1) = CommentCharacter Then
                             ' Outside a quote, the rest of the line from here is wrapped in the
                             ' comment tag. The loop then stops, so no keyword colouring happens
                             ' after it.
                             If InQuote = False Then
-                                TmpWord &= CommentTag & Mid(TmpString, X) & EndTag
+                                TmpWord &= CommentTag & Replace(Replace(Replace(Replace(Mid(TmpString, X), "&", "&amp;"), """", "&quot;"), "<", "&lt;"), ">", "&gt;") & EndTag
                                 LineString &= TmpWord & " "
                                 FirstPass = False
                                 Exit For

@@ -66,9 +66,9 @@ Public Class talroZa
 
     End Sub
 Private Sub RTF_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RTF.SelectionChanged
-        Dim CurrentFirstVisibleLine As Integer
+        Dim CurrentFirstVisibleLine As Integer = FirstVisibleLine()
 
-        If RTF_FirstVisibleLine < CurrentFirstVisibleLine Then
+        If RTF_FirstVisibleLine <> CurrentFirstVisibleLine Then
             RTF_FirstVisibleLine = CurrentFirstVisibleLine
             If m_Sidebar_ShowLineNumbers = True Then
                 LockUpdate(True)
@@ -985,7 +985,7 @@ Public Property TextEditor_CommentTextColor() As Color
             'Parse Comments
             cm = InStr(.Text, m_TextEditor_CommentCharacter)
 
-            If cm > 0 Then
+            If cm > 0 AndAlso m_TextEditor_CommentCharacter <> "" Then
 
                 ' If this line is part of Block comment then..
                 If Not NewLine Then

@@ -92,6 +92,19 @@ Public Class TalroZaTests
     End Sub
 
     <Fact>
+    Public Sub WithNoCommentCharacterNoLineIsAComment()
+        Editor.TextEditor_CommentCharacter = ""
+        Editor.Text = "a = ""b""" & vbLf & "c"
+        Editor.RecolorCode()
+        Editor.SelectText(8, 0)
+        Editor.RTF.Modified = True
+        Press(Keys.A, "OnKeyUp")
+
+        Assert.Equal(Color.Blue.ToArgb(), ColorAt(0).ToArgb())
+        Assert.Equal(Color.Blue.ToArgb(), ColorAt(8).ToArgb())
+    End Sub
+
+    <Fact>
     Public Sub ACommentMarkerInsideQuotesIsNotAComment()
         Editor.Text = "a = ""<!-- b"" <!-- c"
         Editor.RecolorCode()
@@ -140,6 +153,8 @@ Public Class TalroZaTests
         Part(Of TextBox)("txtFind").Text = "AB"
 
         Part(Of Button)("cmdFind").PerformClick()
+        Assert.Equal(0, Editor.RTF.SelectionStart)
+        Part(Of Button)("cmdFind").PerformClick()
         Assert.Equal(3, Editor.RTF.SelectionStart)
         Part(Of Button)("cmdFind").PerformClick()
         Assert.Equal(6, Editor.RTF.SelectionStart)
@@ -175,14 +190,14 @@ Public Class TalroZaTests
         Assert.Equal("html <b> & body", Editor.Text)
 
         Editor.Text = "a<b" & vbLf & "c"
-        Assert.Equal("a<b<br>c", Editor.ConvertToHTML(False, False, False))
+        Assert.Equal("a&lt;b<br>c", Editor.ConvertToHTML(False, False, False))
 
         Dim Path As String = IO.Path.GetTempFileName()
         Editor.ExportToHtml(Path)
         Assert.StartsWith("<html><head><title>Source Code</title></head>", File.ReadAllText(Path))
         Assert.EndsWith("a&lt;b <br>c <br></body></html>", File.ReadAllText(Path))
         Editor.ExportToHtml(Path, False)
-        Assert.EndsWith(">a<b<br>c</body></html>", File.ReadAllText(Path))
+        Assert.EndsWith(">a&lt;b<br>c</body></html>", File.ReadAllText(Path))
         File.Delete(Path)
     End Sub
 
