@@ -36,7 +36,8 @@ Public Class Csseditor
                 userfile = userfile & filey & Chr(13) & Chr(10)
             Loop
             TalroZa1.Text = userfile
-        Catch
+        Catch ex As Exception
+            MsgBox("Could not open " & OpenFileDialog1.FileName & vbNewLine & ex.Message)
         Finally
             ' File number 1 is shared with Save, so it is released here even when reading fails.
             FileClose(1)
@@ -72,7 +73,10 @@ Public Class Csseditor
     End Sub
 
     Private Sub GotoLineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GotoLineToolStripMenuItem.Click
-        TalroZa1.GoToLine(CInt(InputBox("Line Number:", "Go to line")))
+        Dim LineNumber As Integer
+        If Integer.TryParse(InputBox("Line Number:", "Go to line"), LineNumber) Then
+            TalroZa1.GoToLine(LineNumber)
+        End If
     End Sub
 
     Private Sub ImportToHTMLToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportToHTMLToolStripMenuItem.Click

@@ -90,17 +90,16 @@ Partial Public Class Main
 
 #Region "Copy Menues"
     Private Sub FilePathToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilePathToolStripMenuItem.Click
-        ' SetText raises an exception for empty text, so an empty My.Settings.Opened leaves the
-        ' clipboard cleared.
+        ' SetText raises an exception for empty text, so an empty My.Settings.Opened only leaves
+        ' the clipboard cleared.
         My.Computer.Clipboard.Clear()
-        My.Computer.Clipboard.SetText(My.Settings.Opened)
+        If My.Settings.Opened <> "" Then My.Computer.Clipboard.SetText(My.Settings.Opened)
     End Sub
 
     Private Sub DocumentTitleToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentTitleToolStripMenuItem.Click
         My.Computer.Clipboard.Clear()
-        ' Same rule: a preview page without a title leaves the clipboard cleared and raises an
-        ' exception.
-        My.Computer.Clipboard.SetText(WebBrowser1.DocumentTitle)
+        ' Same rule: a preview page without a title only leaves the clipboard cleared.
+        If WebBrowser1.DocumentTitle <> "" Then My.Computer.Clipboard.SetText(WebBrowser1.DocumentTitle)
     End Sub
 
     Private Sub ClipboardToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClipboardToolStripMenuItem.Click

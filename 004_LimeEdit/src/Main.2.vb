@@ -40,7 +40,12 @@ Partial Public Class Main
                     Dim newversion As String
                     Dim newversion2 As String
                     Dim MyWeb = New WebClient
-                    newversion = MyWeb.DownloadString("http://www.htmleditor.example/update.php")
+                    ' The check at start is skipped when the update server cannot be reached.
+                    Try
+                        newversion = MyWeb.DownloadString("http://www.htmleditor.example/update.php")
+                    Catch ex As WebException
+                        Exit Sub
+                    End Try
                     If (newversion.Contains(Application.ProductVersion)) Then
 
                     Else
@@ -59,6 +64,8 @@ Partial Public Class Main
                             Downloader = My.Computer.FileSystem.SpecialDirectories.MyDocuments + "\TempFolder"
 
 
+                            ' Binary mode does not truncate, so an older, longer copy is deleted first.
+                            File.Delete(Downloader + "\Downloader.exe")
                             FileOpen(1, Downloader + "\Downloader.exe", OpenMode.Binary, OpenAccess.ReadWrite)
                             FilePut(1, newversion2 & "@@Tutorial@@" & Application.ExecutablePath)
                             FileClose(1)
@@ -166,7 +173,7 @@ Partial Public Class Main
         Dim TempTextFukF As String
         TempTextFuk = ""
         TempTextFukF = ""
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         If Not OpenFileDialog1.FileName = "" Then
 
 
@@ -210,7 +217,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub BodybodyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BodybodyToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         If TalroZa1.SelectedText = "" Then
 
@@ -262,7 +269,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub FontfontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontfontToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
 
         If TalroZa1.SelectedText = "" Then
 
@@ -371,7 +378,7 @@ Partial Public Class Main
         Dim TempTextFukF As String
         TempTextFuk = ""
         TempTextFukF = ""
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
         If Not OpenFileDialog1.FileName = "" Then
         End If
 
@@ -386,8 +393,8 @@ Partial Public Class Main
             TalroZa1.Text = TempTextFuk
             My.Settings.Opened = OpenFileDialog1.FileName
             ReColor()
-        Catch
-
+        Catch ex As Exception
+            MsgBox("Could not open " & OpenFileDialog1.FileName & vbNewLine & ex.Message)
         Finally
             FileClose(1)
         End Try

@@ -33,11 +33,11 @@ Partial Public Class Main
         End If
         'Save As
         If e.KeyCode = Keys.S And e.Modifiers = Keys.Control + Keys.Shift Then
-            SaveToolStripMenuItem.PerformClick()
+            SaveAsToolStripMenuItem.PerformClick()
         End If
         'open
         If e.KeyCode = Keys.O And e.Modifiers = Keys.Control Then
-            SaveAsToolStripMenuItem.PerformClick()
+            OpenToolStripMenuItem.PerformClick()
         End If
         'Find
         If e.KeyCode = Keys.F And e.Modifiers = Keys.Control Then
@@ -110,7 +110,13 @@ Partial Public Class Main
         If IO.File.Exists(Application.StartupPath & "\Update.exe") Then
             If My.Computer.Network.IsAvailable = True Then
                 Dim request As Net.WebClient = New System.Net.WebClient
-                Dim response As String = request.DownloadString("http://www.html-editor.example/update.php")
+                Dim response As String
+                Try
+                    response = request.DownloadString("http://www.html-editor.example/update.php")
+                Catch ex As WebException
+                    MsgBox("Error, Try Again Later")
+                    Exit Sub
+                End Try
                 If response.Contains(Application.ProductVersion) Then
                     MsgBox("No New Updates :D")
 
@@ -130,6 +136,8 @@ Partial Public Class Main
                         Thread.Sleep(300)
 
                         Dim PathDir As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\TempFolder"
+                        ' Binary mode does not truncate, so an older, longer copy is deleted first.
+                        File.Delete(PathDir & "\Downloader.exe")
                         FileOpen(1, PathDir & "\Downloader.exe", OpenMode.Binary, OpenAccess.ReadWrite)
                         FilePut(1, buf & "@@Tutorial@@" & Application.ExecutablePath)
                         FileClose(1)
@@ -209,8 +217,8 @@ Partial Public Class Main
                     My.Settings.Opened = _cmd
                     ReColor()
                     TalroZa1.Enabled = True
-                Catch
-
+                Catch ex As Exception
+                    MsgBox("Could not open " & _cmd & vbNewLine & ex.Message)
                 Finally
 
                     FileClose(1)
@@ -325,7 +333,8 @@ Partial Public Class Main
             Then
                 SaveFileDialog1.FileName = WebBrowser1.DocumentTitle
 
-                SaveFileDialog1.ShowDialog()
+                ' Cancelling the dialog saves nothing and keeps LimeEdit open.
+                If SaveFileDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then SaveFileDialog1.FileName = ""
                 If SaveFileDialog1.FileName <> "" Then
                     FileOpen(1, SaveFileDialog1.FileName, OpenMode.Output)
 
@@ -334,7 +343,7 @@ Partial Public Class Main
                     My.Settings.Opened = SaveFileDialog1.FileName
 
                 Else
-
+                    e.Cancel = True
                 End If
             ElseIf True Then
                 RemoveHandler Me.Closing, AddressOf Form1_Closing
@@ -572,7 +581,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub TextFieldToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextFieldToolStripMenuItem.Click
-        TalroZa1.SelectedText = "<textfield>" & TalroZa1.SelectedText & "</textfield>"
+        TalroZa1.SelectedText = "<textarea>" & TalroZa1.SelectedText & "</textarea>"
 
     End Sub
 

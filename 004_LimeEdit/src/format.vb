@@ -4,10 +4,13 @@
 ''' </summary>
 Public Class format
     Private Sub format_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The main window stays hidden until BackToLimeEditToolStripMenuItem_Click shows it
-        ' again.
+        ' The main window stays hidden until this window closes, by Back or by its close button.
         My.Forms.Main.Hide()
         Timer1.Enabled = True
+    End Sub
+
+    Private Sub format_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        My.Forms.Main.Show()
     End Sub
 
     ''' <summary>

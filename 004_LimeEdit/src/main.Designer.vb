@@ -985,6 +985,7 @@ Partial Class Main
         resources.ApplyResources(Me, "$this")
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.Controls.Add(Me.SplitContainer1)
+        Me.KeyPreview = True
         Me.MainMenuStrip = Me.MenuStrip2
         Me.Name = "Main"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized

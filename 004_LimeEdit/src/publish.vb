@@ -80,18 +80,19 @@ Public Class publish
     End Sub
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim myOpenDialog As New OpenFileDialog
+        Using myOpenDialog As New OpenFileDialog
 
-        'Set up attributes for the Open dialogbox.
+            'Set up attributes for the Open dialogbox.
 
-        myOpenDialog.DefaultExt = "html"
-        myOpenDialog.Filter = "All Files|*.*"
+            myOpenDialog.DefaultExt = "html"
+            myOpenDialog.Filter = "All Files|*.*"
 
-        'Show Open dialog. 
-        myOpenDialog.FileName = TextBox1.Text
-        If myOpenDialog.ShowDialog() <> DialogResult.OK Then Exit Sub   ' Show the dialog.
-        ' The chosen file's folder replaces the one in TextBox2, which the save step uses as its base path.
-        TextBox2.Text = Path.GetDirectoryName(myOpenDialog.FileName)
+            'Show Open dialog. 
+            myOpenDialog.FileName = TextBox1.Text
+            If myOpenDialog.ShowDialog() <> DialogResult.OK Then Exit Sub   ' Show the dialog.
+            ' The chosen file's folder replaces the one in TextBox2, which the save step uses as its base path.
+            TextBox2.Text = Path.GetDirectoryName(myOpenDialog.FileName)
+        End Using
 
     End Sub
 End Class

@@ -14,6 +14,17 @@ Public Class FormsBTests
     End Sub
 
     <Fact>
+    Public Sub AudioImportInsertsAPlayerOfTheChosenFile()
+        Dim form = MyProject.Forms.audioimport
+        form.Show()
+        form.TextBox1.Text = "/music/it's.mp3"
+        form.Button2.PerformClick()
+
+        Assert.Contains("<PARAM NAME='URL' VALUE='/music/it&#39;s.mp3'>", Editor.Text)
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub FaviconInsertsIconLinkAtCaret()
         Dim form = MyProject.Forms.favicon
         form.Show()

@@ -192,6 +192,28 @@ Public Class MainTests
     End Sub
 
     <Fact>
+    Public Sub ClosingTheWysiwygEditorShowsLimeEditAgain()
+        Dim Wysiwyg As LimeEdit.format = MyProject.Forms.format
+        Wysiwyg.Show()
+        Assert.False(MyProject.Forms.Main.Visible)
+
+        Wysiwyg.Close()
+        Assert.True(MyProject.Forms.Main.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CopyingAnEmptyFilePathOrTitleLeavesTheClipboardEmpty()
+        Clipboard.SetText("old")
+        MySettings.Default.Opened = ""
+        MyProject.Forms.Main.FilePathToolStripMenuItem.PerformClick()
+        Assert.False(Clipboard.ContainsText())
+
+        Clipboard.SetText("old")
+        MyProject.Forms.Main.DocumentTitleToolStripMenuItem.PerformClick()
+        Assert.False(Clipboard.ContainsText())
+    End Sub
+
+    <Fact>
     Public Sub TheWysiwygEditorUndoesAndRedoesItsChanges()
         Dim Wysiwyg As LimeEdit.format = MyProject.Forms.format
         Wysiwyg.Show()
