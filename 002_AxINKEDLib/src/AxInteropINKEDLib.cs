@@ -1,8 +1,6 @@
 namespace AxINKEDLib
 
 {
-    using System;
-using System.Windows.Forms;
 
 	
     public class _IInkEditEvents_KeyDownEvent

@@ -3,7 +3,6 @@ using System.Collections;
 using System.Runtime.InteropServices;
 using System.Runtime.InteropServices.ComTypes;
 using System.Threading;
-using INKEDLib;
 
 namespace INKEDLib
 {
@@ -229,7 +228,7 @@ namespace INKEDLib
         private void Init()
         {
             IConnectionPoint connectionPoint = default;
-            Guid GUID;
+            Guid iid;
             // The IID is kept as raw bytes in the order the Guid(byte[]) constructor reads them.
             // That constructor requires exactly 16 bytes.
             byte[] iidBytes = new byte[16];
@@ -249,11 +248,11 @@ namespace INKEDLib
             iidBytes[13] = 142;
             iidBytes[14] = 155;
             iidBytes[15] = 188;
-            GUID = new Guid(iidBytes);
+            iid = new Guid(iidBytes);
             // If the container has no connection point for this IID, interop turns the failing
             // HRESULT into an exception. m_ConnectionPoint then stays null, and the next add tries
             // again.
-            m_ConnectionPointContainer.FindConnectionPoint(ref GUID, out connectionPoint);
+            m_ConnectionPointContainer.FindConnectionPoint(ref iid, out connectionPoint);
             m_ConnectionPoint = connectionPoint;
             // A new, empty list is safe here, because Init only runs when no sink is attached.
             m_aEventSinkHelpers = new ArrayList();
