@@ -101,16 +101,12 @@ Module modExportToHtml
         '
     End Sub
     Private Function HTML_Body(ByVal RTF As RichTextBox, ByVal KeywordTag As String, ByVal CommentTag As String, ByVal NormalTag As String, ByVal EndTag As String, ByVal KeywordList As String, ByVal KeywordDelimiter As String, ByVal CommentCharacter As String) As String
-        Dim LengthOfLine As Integer
         Dim TmpWord As String
-        Dim FirstPass As Boolean
         Dim TmpChar As String
         Dim TmpString As String
         Dim LineString As String
         Dim TotalString As New StringBuilder
         Dim InQuote As Boolean
-        '
-        Dim LineCounter As Integer
         '
         Dim KeyWordArray() As String
 
@@ -120,16 +116,14 @@ Module modExportToHtml
         Call LockUpdate(True)
         With RTF
             ' Upper bound is the last line index. Empty text gives -1, so the loop does not run.
-            LineCounter = .Lines.GetUpperBound(0)
-            For i As Integer = 0 To LineCounter 'For each Line of the RTF
+            For i As Integer = 0 To .Lines.GetUpperBound(0) 'For each Line of the RTF
                 ' Tabs become five spaces, matching the &nbsp; run at the end of the loop. The
                 ' trailing space acts as a delimiter, so the last word on the line is still
                 ' flushed and tested.
                 TmpString = Replace(Replace(.Lines(i), vbLf, ""), vbTab, "     ") & " "
-                LengthOfLine = Len(TmpString)
                 TmpWord = ""
                 LineString = ""
-                For X As Integer = 1 To LengthOfLine 'Parse Each Line For Words and Spaces
+                For X As Integer = 1 To Len(TmpString) 'Parse Each Line For Words and Spaces
                     TmpChar = Mid(TmpString, X, 1)
                     ' A space, dot or parenthesis ends a word. The delimiter is kept in the output
                     ' right after the word.
@@ -152,7 +146,6 @@ Module modExportToHtml
                             If InQuote = False Then
                                 TmpWord &= CommentTag & Replace(Replace(Replace(Replace(Mid(TmpString, X), "&", "&amp;"), """", "&quot;"), "<", "&lt;"), ">", "&gt;") & EndTag
                                 LineString &= TmpWord & " "
-                                FirstPass = False
                                 Exit For
                             End If
                         End If

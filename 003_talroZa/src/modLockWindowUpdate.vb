@@ -7,29 +7,25 @@ Module modLockWindowUpdate
     Private Declare Function GetDesktopWindow Lib "user32" () As Integer
 
     Public Sub LockUpdate(ByVal LockIt As Boolean)
-        Dim C As Long
-
         'if true then disable painting
         If LockIt = True Then
             ' Locking the desktop window stops repainting of every window until unlocked.
-            C = LockWindowUpdate(GetDesktopWindow)
+            LockWindowUpdate(GetDesktopWindow)
 
             'else re-enable painting
         Else
-            C = LockWindowUpdate(0)
+            LockWindowUpdate(0)
         End If
     End Sub
 
     Public Sub LockUpdate(ByVal LockIt As Boolean, ByVal hWnd As Integer)
-        Dim C As Long
-
         'if true then disable painting
         If LockIt = True Then
-            C = LockWindowUpdate(hWnd)
+            LockWindowUpdate(hWnd)
 
             'else re-enable painting
         Else
-            C = LockWindowUpdate(0)
+            LockWindowUpdate(0)
         End If
     End Sub
 End Module

@@ -158,8 +158,6 @@ Private Sub RTF_KeyPress(ByVal sender As System.Object, ByVal e As System.Window
     End Sub
     Private Sub RTF_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles RTF.KeyUp
 
-        Dim TextToColor As String
-
         ' The previous caret position must be saved before it is overwritten. ParsePastedText
         ' recolors every line between these two positions. A paste that moves the caret from 10 to
         ' 40 recolors the lines of both and all lines between.
@@ -174,9 +172,7 @@ Private Sub RTF_KeyPress(ByVal sender As System.Object, ByVal e As System.Window
 
                     If Not PasteFlag Then
 
-                        TextToColor = LineText()
-
-                        ParseText(TextToColor)
+                        ParseText(LineText())
 
                         ' ParseText moved the selection, so the caret goes back. No colour is set
                         ' with no selection: Mono's RichTextBox then fails to draw the line, and the
@@ -934,10 +930,9 @@ Public Property TextEditor_CommentTextColor() As Color
     ''' </summary>
     Private Sub ParseText(ByVal Text As String)
 
-        Dim Colored As Boolean, TempChar As String = "", u As Integer = 0, p As Integer = 0, cm As Integer = 0
+        Dim Colored As Boolean, TempChar As String = "", u As Integer = 0, CommentStart As Integer = 0
         Dim rm As Match
-        Dim NewLine As Boolean = False
-        Dim BlockComment As Boolean = False
+        Dim InQuote As Boolean = False
 
         Dim pattern As String
 
@@ -965,7 +960,7 @@ Public Property TextEditor_CommentTextColor() As Color
 
             'Parse Strings
 
-            pattern = chr(34) & "+.*" & chr(34) & "+"
+            pattern = Chr(34) & "+.*" & Chr(34) & "+"
 
             ' This match is greedy and runs from the first quote to the last one on the line. In a
             ' = "x" & "y" the whole span "x" & "y" is reset to normal text, which also undoes any
@@ -975,31 +970,29 @@ Public Property TextEditor_CommentTextColor() As Color
                 .Select(rm.Index, rm.Length)
                 .SelectionColor = m_TextEditor_NormalTextColor
                 Colored = True
-                ' From here NewLine only records that a quote was seen. It decides which of the
+                ' From here InQuote only records that a quote was seen. It decides which of the
                 ' two comment passes below runs.
-                NewLine = True
+                InQuote = True
 
             Next
 
 
             'Parse Comments
-            cm = InStr(.Text, m_TextEditor_CommentCharacter)
+            CommentStart = InStr(.Text, m_TextEditor_CommentCharacter)
 
-            If cm > 0 AndAlso m_TextEditor_CommentCharacter <> "" Then
+            If CommentStart > 0 AndAlso m_TextEditor_CommentCharacter <> "" Then
 
                 ' If this line is part of Block comment then..
-                If Not NewLine Then
+                If Not InQuote Then
 
-                    p = Len(.Text)
-                    .Select(cm - 1, p)
+                    .Select(CommentStart - 1, Len(.Text))
 
                     .SelectionColor = m_TextEditor_CommentTextColor
 
                     Colored = True
 
                 Else
-                    NewLine = False
-                    BlockComment = False
+                    InQuote = False
 
                     'Parse Block Comments
 
@@ -1008,18 +1001,18 @@ Public Property TextEditor_CommentTextColor() As Color
                         TempChar = Mid$(RTF_Temp.Text, u, 1)
 
                         'Check if we our current position is in a String
-                        If TempChar = chr(34) Then
+                        If TempChar = Chr(34) Then
 
-                            If NewLine = True Then
-                                NewLine = False
+                            If InQuote = True Then
+                                InQuote = False
                             Else
-                                NewLine = True
+                                InQuote = True
                             End If
 
                         ElseIf TempChar & Mid$(RTF_Temp.Text, u + 1, Len(m_TextEditor_CommentCharacter) - 1) = m_TextEditor_CommentCharacter Then
                             'If We are not in a string, see if we are at the start of a comment
 
-                            If NewLine = False Then
+                            If InQuote = False Then
                                 ' u is 1-based while Select is 0-based. Every later marker
                                 ' recolors to the end again, which gives the same result.
                                 .Select(u - 1, Len(RTF_Temp.Text))
