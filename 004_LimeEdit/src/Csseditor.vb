@@ -33,7 +33,7 @@ Public Class Csseditor
                 filey = LineInput(1)
                 ' Each line gets CRLF appended back, so loaded text ends with a trailing newline;
                 ' an empty file leaves the box empty.
-                userfile = userfile & filey & Chr(13) & Chr(10)
+                userfile = userfile & filey & vbCrLf
             Loop
             TalroZa1.Text = userfile
         Catch ex As Exception

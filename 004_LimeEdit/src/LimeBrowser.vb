@@ -1,22 +1,22 @@
 Public Class LimeBrowser
 
-    Private Sub ToolStripButton1_Click(sender As System.Object, e As System.EventArgs) Handles Back.Click
+    Private Sub Back_Click(sender As System.Object, e As System.EventArgs) Handles Back.Click
         WebBrowser1.GoBack()
     End Sub
 
-    Private Sub ToolStripButton2_Click(sender As System.Object, e As System.EventArgs) Handles Forward.Click
+    Private Sub Forward_Click(sender As System.Object, e As System.EventArgs) Handles Forward.Click
         WebBrowser1.GoForward()
     End Sub
 
-    Private Sub ToolStripButton3_Click(sender As System.Object, e As System.EventArgs) Handles RefreshImage.Click
+    Private Sub RefreshImage_Click(sender As System.Object, e As System.EventArgs) Handles RefreshImage.Click
         WebBrowser1.Refresh()
     End Sub
 
-    Private Sub ToolStripButton4_Click(sender As System.Object, e As System.EventArgs) Handles Go.Click
+    Private Sub Go_Click(sender As System.Object, e As System.EventArgs) Handles Go.Click
         WebBrowser1.Navigate(ToolStripTextBox1.Text)
     End Sub
 
-    Private Sub ToolStripButton5_Click(sender As System.Object, e As System.EventArgs) Handles StopLoading.Click
+    Private Sub StopLoading_Click(sender As System.Object, e As System.EventArgs) Handles StopLoading.Click
         WebBrowser1.Stop()
     End Sub
 

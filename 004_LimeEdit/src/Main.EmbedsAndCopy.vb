@@ -3,13 +3,13 @@ Partial Public Class Main
 
     Private Sub LikeBoxToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LikeBoxToolStripMenuItem.Click
         Const HTML_STUFF As String = "http://www.facebook.com/plugins/like.php?href="
-        Dim SOMETHING As String = InputBox("Please enter the URL of the website to like.", "Input FB Like Box", "")
+        Dim URL As String = InputBox("Please enter the URL of the website to like.", "Input FB Like Box", "")
         ' InputBox returns an empty string both for Cancel and for a blank entry, so either one
         ' inserts nothing.
-        If SOMETHING = "" Then
+        If URL = "" Then
             Exit Sub
         End If
-        TalroZa1.SelectedText = ("<iframe src='" & HTML_STUFF & SOMETHING & "' scrolling='no' frameborder='0' " & "style='border:none; width:450px; height:80px'></iframe>")
+        TalroZa1.SelectedText = ("<iframe src='" & HTML_STUFF & URL & "' scrolling='no' frameborder='0' " & "style='border:none; width:450px; height:80px'></iframe>")
     End Sub
 
     Private Sub CommentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommentsToolStripMenuItem.Click
@@ -19,19 +19,15 @@ Partial Public Class Main
 
     Private Sub VideoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VideoToolStripMenuItem.Click
         Dim RESPONSE As String = InputBox("Please enter the URL of the youtube video:", "Insert Youtube Video", "")
-        Dim WEBSTUFF, WEBSITE, WWWSITE As String
         If RESPONSE = "" Then Exit Sub
         If RESPONSE.StartsWith("http://www.youtube.com/watch?v=") Then
-            WEBSITE = Mid(RESPONSE, 32)
-            TalroZa1.SelectedText = "<iframe title='YouTube video player' width='480' height='390' src='http://www.youtube.com/embed/" & WEBSITE & "' frameborder='0' allowfullscreen></iframe>"
+            TalroZa1.SelectedText = "<iframe title='YouTube video player' width='480' height='390' src='http://www.youtube.com/embed/" & Mid(RESPONSE, 32) & "' frameborder='0' allowfullscreen></iframe>"
         ElseIf RESPONSE.StartsWith("www.youtube.com/watch?v=") Then
             ' Same rule with a 24-character prefix, so the kept part starts at 25.
-            WWWSITE = Mid(RESPONSE, 25)
-            TalroZa1.SelectedText = "<iframe title='YouTube video player' width='480' height='390' src='http://www.youtube.com/embed/" & WWWSITE & "' frameborder='0' allowfullscreen></iframe>"
+            TalroZa1.SelectedText = "<iframe title='YouTube video player' width='480' height='390' src='http://www.youtube.com/embed/" & Mid(RESPONSE, 25) & "' frameborder='0' allowfullscreen></iframe>"
         ElseIf RESPONSE.StartsWith("youtube.com/watch?v=") Then
             ' Same rule with a 20-character prefix, so the kept part starts at 21.
-            WEBSTUFF = Mid(RESPONSE, 21)
-            TalroZa1.SelectedText = "<iframe title='YouTube video player' width='480' height='390' src='http://www.youtube.com/embed/" & WEBSTUFF & "' frameborder='0' allowfullscreen></iframe>"
+            TalroZa1.SelectedText = "<iframe title='YouTube video player' width='480' height='390' src='http://www.youtube.com/embed/" & Mid(RESPONSE, 21) & "' frameborder='0' allowfullscreen></iframe>"
         End If
     End Sub
 

@@ -206,7 +206,7 @@ Partial Public Class Main
                     FileOpen(1, _cmd, OpenMode.Input)
                     While Not EOF(1)
                         line = LineInput(1)
-                        fl = fl & line & Chr(13) & Chr(10)
+                        fl = fl & line & vbCrLf
                     End While
 
                     If Not _cmd.EndsWith(".html") And Not _cmd.EndsWith(".htm") Then
@@ -315,7 +315,7 @@ Partial Public Class Main
                 Me.WindowState = FormWindowState.Minimized
                 Me.ShowInTaskbar = False
 
-            ElseIf True Then
+            Else
                 e.Cancel = False
                 ' Mono's Application.Exit raises Closing again on this form: it must not ask again.
                 RemoveHandler Me.Closing, AddressOf Form1_Closing
@@ -345,7 +345,7 @@ Partial Public Class Main
                 Else
                     e.Cancel = True
                 End If
-            ElseIf True Then
+            Else
                 RemoveHandler Me.Closing, AddressOf Form1_Closing
                 Application.Exit()
 
@@ -414,12 +414,12 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub UNDERLINEDToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnderlinedToolStripMenuItem.Click
+    Private Sub UnderlinedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnderlinedToolStripMenuItem.Click
         TalroZa1.SelectedText = "<U>" & TalroZa1.SelectedText & "</U>"
 
     End Sub
 
-    Private Sub ILITICToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItalicToolStripMenuItem.Click
+    Private Sub ItalicToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItalicToolStripMenuItem.Click
         TalroZa1.SelectedText = "<EM>" & TalroZa1.SelectedText & "</EM>"
 
     End Sub
@@ -585,7 +585,7 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub FullscreenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimePaint.Click
+    Private Sub LimePaint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LimePaint.Click
         If IO.File.Exists(Application.StartupPath & "\LimePaint.exe") Then
             MsgBox("LimePaint only offers basic features, for more advanced photo editing I would recommend:" & vbNewLine & vbNewLine & "Paint.net" & vbNewLine & "Photoshop" & vbNewLine & "GIMP")
             System.Diagnostics.Process.Start(Application.StartupPath & "\LimePaint.exe")

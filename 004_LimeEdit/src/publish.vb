@@ -37,15 +37,12 @@ Public Class publish
 
     End Sub
 
-    ''' <summary>
-    ''' Handles btn1, not Button3.
-    ''' </summary>
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
+    Private Sub btn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn1.Click
         Process.Start("http://www.000webhost.com/AFFILIATE_ID.html")
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn.Click
+    Private Sub btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn.Click
         'This is where the code happens
         'Variables
         Dim pathtoopen As String
@@ -79,7 +76,7 @@ Public Class publish
         End If
     End Sub
 
-    Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Using myOpenDialog As New OpenFileDialog
 
             'Set up attributes for the Open dialogbox.
